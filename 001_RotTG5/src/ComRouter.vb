@@ -430,6 +430,12 @@ Public Class ComRouter
     Public Function GetOfertasPub() As String
         Dim str As String = ""
         objWSE.CookieContainer = cookies
+        Try
+            str = objWSE.GetOfertasPub(False)
+
+        Catch ex As Exception
+            Throw New Exception(ex.ToString)
+        End Try
         Return str
     End Function
 
@@ -606,7 +612,7 @@ Public Class ThreadStreamer
             Dim x As New GarbeRio.Xml.STXmlReader(retorno, False)
             Dim numOrds As Long
             Dim a As Long
-            numOrds = x.getCountTagPai("ords")
+            numOrds = x.getCountTagPai("o")
             For a = 0 To numOrds - 1
                 ordem = x.getConteudoTag("", "o", CInt(a), "")
                 ' Empty entries are skipped so they never reach the timestamp parse.

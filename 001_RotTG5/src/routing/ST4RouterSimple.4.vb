@@ -22,6 +22,76 @@ Namespace routing
         
         Public Event GetSubContasCompactadoCompleted As GetSubContasCompactadoCompletedEventHandler
         
+        Public Event GetSubContasShortCompleted As GetSubContasShortCompletedEventHandler
+        
+        Public Event GetSubContasAssOrdCompleted As GetSubContasAssOrdCompletedEventHandler
+        
+        Public Event GetExecucoesOrdemCompleted As GetExecucoesOrdemCompletedEventHandler
+        
+        Public Event GetDetalhesOrdemCompleted As GetDetalhesOrdemCompletedEventHandler
+        
+        Public Event GetResumoOrdemCompleted As GetResumoOrdemCompletedEventHandler
+        
+        Public Event GetResumoOrdemBmfCompleted As GetResumoOrdemBmfCompletedEventHandler
+        
+        Public Event GetDicionarioPapelCompleted As GetDicionarioPapelCompletedEventHandler
+        
+        Public Event GetOfertasPubCompleted As GetOfertasPubCompletedEventHandler
+        
+        Public Event InserePedOfertaPubCompleted As InserePedOfertaPubCompletedEventHandler
+        
+        Public Event AlteraPedOfertaPubCompleted As AlteraPedOfertaPubCompletedEventHandler
+        
+        Public Event ExcluiPedOfertaPubCompleted As ExcluiPedOfertaPubCompletedEventHandler
+        
+        Public Event ValidaPedOfertaPubCompleted As ValidaPedOfertaPubCompletedEventHandler
+        
+        Public Event DesvalidaPedOfertaPubCompleted As DesvalidaPedOfertaPubCompletedEventHandler
+        
+        Public Event ValidaLimPedOfrPubCompleted As ValidaLimPedOfrPubCompletedEventHandler
+        
+        Public Event InsereOfertaCompleted As InsereOfertaCompletedEventHandler
+        
+        Public Event AlteraOfertaCompleted As AlteraOfertaCompletedEventHandler
+        
+        Public Event ExcluiOfertaCompleted As ExcluiOfertaCompletedEventHandler
+        
+        Public Event GetOfertasCompleted As GetOfertasCompletedEventHandler
+        
+        Public Event GetItemOfertaCompleted As GetItemOfertaCompletedEventHandler
+        
+        Public Event GetPedidoOfertaCompleted As GetPedidoOfertaCompletedEventHandler
+        
+        Public Event GetItemPedOfertaCompleted As GetItemPedOfertaCompletedEventHandler
+        
+        Public Event AssociaPDFOfertaCompleted As AssociaPDFOfertaCompletedEventHandler
+        
+        Public Event ResultadoOfertaCompleted As ResultadoOfertaCompletedEventHandler
+        
+        Public Event GetResultOfertasCompleted As GetResultOfertasCompletedEventHandler
+        
+        Public Event GetItemPDFOfertaCompleted As GetItemPDFOfertaCompletedEventHandler
+        
+        Public Event GetExecucoesClienteCompleted As GetExecucoesClienteCompletedEventHandler
+        
+        Public Event GetExecucoesDiaClienteCompleted As GetExecucoesDiaClienteCompletedEventHandler
+        
+        Public Event GetSaldoCompleted As GetSaldoCompletedEventHandler
+        
+        Public Event GetSaldoBMFCompleted As GetSaldoBMFCompletedEventHandler
+        
+        Public Event GetCustodiaPapelClienteBMFCompleted As GetCustodiaPapelClienteBMFCompletedEventHandler
+        
+        Public Event GetFaturaCompleted As GetFaturaCompletedEventHandler
+        
+        Public Event GetAssessoresCompleted As GetAssessoresCompletedEventHandler
+        
+        Public Event GetExtratoCompleted As GetExtratoCompletedEventHandler
+        
+        Public Event GetTravasCompleted As GetTravasCompletedEventHandler
+        
+        Public Event GetVencOpcCompleted As GetVencOpcCompletedEventHandler
+        
         Public Overloads Sub InsereOfrEmprestimoAsync(ByVal p_ofertas As String, ByVal userState As Object)
             ' The delegate is created once and reused by every later call. This handler runs
             ' through the SynchronizationContext captured when InvokeAsync is called. Start the

@@ -465,6 +465,32 @@ Namespace routing
             Me.GetVencOpcAsync(Nothing)
         End Sub
         
+        Public Overloads Sub GetVencOpcAsync(ByVal userState As Object)
+            If (Me.GetVencOpcOperationCompleted Is Nothing) Then
+                Me.GetVencOpcOperationCompleted = AddressOf Me.OnGetVencOpcOperationCompleted
+            End If
+            Me.InvokeAsync("GetVencOpc", New Object(-1) {}, Me.GetVencOpcOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetVencOpcOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetVencOpcCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetVencOpcCompleted(Me, New GetVencOpcCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        Private Function IsLocalFileSystemWebService(ByVal url As String) As Boolean
+            If ((url Is Nothing)  _
+                        OrElse (url Is String.Empty)) Then
+                Return false
+            End If
+            Dim wsUri As System.Uri = New System.Uri(url)
+            If ((wsUri.Port >= 1024)  _
+                        AndAlso (String.Compare(wsUri.Host, "localHost", System.StringComparison.OrdinalIgnoreCase) = 0)) Then
+                Return true
+            End If
+            Return false
+        End Function
     End Class
     
 End Namespace

@@ -315,6 +315,96 @@ Namespace routing
         
         Public Event GetCustodiaPapelCompleted As GetCustodiaPapelCompletedEventHandler
         
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://localhost/ST4WsRouter/SetIntegrador", RequestNamespace:="http://localhost/ST4WsRouter", ResponseNamespace:="http://localhost/ST4WsRouter", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Sub SetIntegrador(ByVal p_integrador As String)
+            Me.Invoke("SetIntegrador", New Object() {p_integrador})
+        End Sub
+        
+        Public Function BeginSetIntegrador(ByVal p_integrador As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetIntegrador", New Object() {p_integrador}, callback, asyncState)
+        End Function
+        
+        Public Sub EndSetIntegrador(ByVal asyncResult As System.IAsyncResult)
+            Me.EndInvoke(asyncResult)
+        End Sub
+        
+        Public Overloads Sub SetIntegradorAsync(ByVal p_integrador As String)
+            Me.SetIntegradorAsync(p_integrador, Nothing)
+        End Sub
+        
+        Public Overloads Sub SetIntegradorAsync(ByVal p_integrador As String, ByVal userState As Object)
+            If (Me.SetIntegradorOperationCompleted Is Nothing) Then
+                Me.SetIntegradorOperationCompleted = AddressOf Me.OnSetIntegradorOperationCompleted
+            End If
+            Me.InvokeAsync("SetIntegrador", New Object() {p_integrador}, Me.SetIntegradorOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetIntegradorOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetIntegradorCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetIntegradorCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://localhost/ST4WsRouter/GetTime", RequestNamespace:="http://localhost/ST4WsRouter", ResponseNamespace:="http://localhost/ST4WsRouter", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTime() As String
+            Dim results() As Object = Me.Invoke("GetTime", New Object(-1) {})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginGetTime(ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetTime", New Object(-1) {}, callback, asyncState)
+        End Function
+        
+        Public Function EndGetTime(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub GetTimeAsync()
+            Me.GetTimeAsync(Nothing)
+        End Sub
+        
+        Public Overloads Sub GetTimeAsync(ByVal userState As Object)
+            If (Me.GetTimeOperationCompleted Is Nothing) Then
+                Me.GetTimeOperationCompleted = AddressOf Me.OnGetTimeOperationCompleted
+            End If
+            Me.InvokeAsync("GetTime", New Object(-1) {}, Me.GetTimeOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetTimeOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetTimeCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetTimeCompleted(Me, New GetTimeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://localhost/ST4WsRouter/GetStatusRoteador", RequestNamespace:="http://localhost/ST4WsRouter", ResponseNamespace:="http://localhost/ST4WsRouter", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetStatusRoteador() As String
+            Dim results() As Object = Me.Invoke("GetStatusRoteador", New Object(-1) {})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginGetStatusRoteador(ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetStatusRoteador", New Object(-1) {}, callback, asyncState)
+        End Function
+        
+        Public Function EndGetStatusRoteador(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub GetStatusRoteadorAsync()
+            Me.GetStatusRoteadorAsync(Nothing)
+        End Sub
+        
+        Public Overloads Sub GetStatusRoteadorAsync(ByVal userState As Object)
+            If (Me.GetStatusRoteadorOperationCompleted Is Nothing) Then
+                Me.GetStatusRoteadorOperationCompleted = AddressOf Me.OnGetStatusRoteadorOperationCompleted
+            End If
+            Me.InvokeAsync("GetStatusRoteador", New Object(-1) {}, Me.GetStatusRoteadorOperationCompleted, userState)
+        End Sub
+        
     End Class
     
 End Namespace
