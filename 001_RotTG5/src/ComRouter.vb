@@ -606,26 +606,33 @@ Public Class ThreadStreamer
 
         Do Until termina = True
             System.Threading.Thread.Sleep(3000)
-            ' The reply is wrapped in a single ords root so it can be parsed as one document.
-            retorno = "<ords>" & objWSE.GetOrdens(maiorDataHora) & "</ords>"
+            ' A failed request or an unreadable reply is dropped, and the next cycle asks again.
+            Try
+                ' The reply is wrapped in a single ords root so it can be parsed as one document.
+                retorno = "<ords>" & objWSE.GetOrdens(maiorDataHora) & "</ords>"
 
-            Dim x As New GarbeRio.Xml.STXmlReader(retorno, False)
-            Dim numOrds As Long
-            Dim a As Long
-            numOrds = x.getCountTagPai("o")
-            For a = 0 To numOrds - 1
-                ordem = x.getConteudoTag("", "o", CInt(a), "")
-                ' Empty entries are skipped so they never reach the timestamp parse.
-                If Not "" = ordem Then
-                    ' Field 4 (index 3) of each pipe-separated order is parsed as a date with
-                    ' the current culture. It replaces the stored value only when strictly
-                    ' later. An order with fewer than 4 fields, or an unparsable date, throws
-                    ' here and ends the loop.
-                    If String.IsNullOrEmpty(maiorDataHora) OrElse DateTime.Compare(DateTime.Parse(CStr(ordem.Split(New Char() {"|"c}).GetValue(3))), DateTime.Parse(maiorDataHora)) > 0 Then
-                        maiorDataHora = CStr(ordem.Split(New Char() {"|"c}).GetValue(3))
+                Dim x As New GarbeRio.Xml.STXmlReader(retorno, False)
+                Dim numOrds As Long
+                Dim a As Long
+                numOrds = x.getCountTagPai("o")
+                For a = 0 To numOrds - 1
+                    ordem = x.getConteudoTag("", "o", CInt(a), "")
+                    ' Empty entries are skipped so they never reach the timestamp parse.
+                    If Not "" = ordem Then
+                        ' Field 4 (index 3) of each pipe-separated order is parsed as a date with
+                        ' the current culture. It replaces the stored value only when strictly
+                        ' later. An order with fewer than 4 fields, or an unparsable date, is
+                        ' skipped.
+                        Try
+                            If DateTime.Compare(DateTime.Parse(CStr(ordem.Split(New Char() {"|"c}).GetValue(3))), If(String.IsNullOrEmpty(maiorDataHora), DateTime.MinValue, DateTime.Parse(maiorDataHora))) > 0 Then
+                                maiorDataHora = CStr(ordem.Split(New Char() {"|"c}).GetValue(3))
+                            End If
+                        Catch ex As Exception
+                        End Try
                     End If
-                End If
-            Next
+                Next
+            Catch ex As Exception
+            End Try
         Loop
     End Sub
     ''' <summary>

@@ -1,5 +1,6 @@
 using System;
 using System.Xml;
+using System.Text.RegularExpressions;
 
 namespace GarbeRio.Xml
 {
@@ -42,11 +43,11 @@ namespace GarbeRio.Xml
 				else
 				{
 					// The two entity replacements must run before the bare "&" replacement, or
-					// "&lt;" would turn into "elt;". Every other "&", including other entity
-					// references, becomes "e" before parsing.
+					// "&lt;" would turn into "elt;". Every other "&" that starts no entity or
+					// character reference becomes "e" before parsing.
 					p_xml = p_xml.Replace("&lt;","@maior@");
 					p_xml = p_xml.Replace("&gt;","@menor@");
-					p_xml = p_xml.Replace("&","e");
+					p_xml = Regex.Replace(p_xml, "&(?!(amp|quot|apos|#[0-9]+|#x[0-9a-fA-F]+);)", "e");
 					
 					doc.LoadXml(p_xml);
 				}

@@ -118,17 +118,24 @@ Public Class ComRouterTests
     End Sub
 
     <Fact>
-    Public Sub ThreadStreamerAsksForOrdersNewerThanTheNewestSeen()
+    Public Sub ThreadStreamerAsksForOrdersNewerThanTheNewestSeenAndOutlivesBadPollsAndOrders()
+        Dim cliente As New routing.ST4RouterSimple With {.Url = url & "/ST4RouterSimple.asmx", .CookieContainer = router.cookies}
+        ' The first poll fails, for there is no session yet; the thread must poll again.
+        Dim streamer As New ThreadStreamer(cliente)
+        Dim fim As DateTime = DateTime.Now.AddSeconds(15)
+        Do Until LogLines().Length >= 1 OrElse DateTime.Now > fim
+            Threading.Thread.Sleep(100)
+        Loop
         router.Login("demo", "secret", "INTEG")
+        ' A '|' in this order's text leaves it with no date in its fourth field.
+        cliente.InsereOrdem(New String() {"VALE3 V 200|lote"})
         router.InsereOrdem("PETR4 C 100")
         router.InsereOrdem("VALE3 V 200")
-        Dim novaHora As String = Ordens(router.GetOrdens(""))(1)(3)
-        Dim cliente As New routing.ST4RouterSimple With {.Url = url & "/ST4RouterSimple.asmx", .CookieContainer = router.cookies}
+        Dim novaHora As String = Ordens(router.GetOrdens(""))(2)(3)
         SyncLock log
             log.GetStringBuilder().Clear()
         End SyncLock
-        Dim streamer As New ThreadStreamer(cliente)
-        Dim fim As DateTime = DateTime.Now.AddSeconds(15)
+        fim = DateTime.Now.AddSeconds(15)
         Do Until LogLines().Length >= 2 OrElse DateTime.Now > fim
             Threading.Thread.Sleep(100)
         Loop

@@ -46,9 +46,9 @@ Public Class STXmlReaderTests
     End Sub
 
     <Fact>
-    Public Sub StringXmlKeepsEscapedBracketsAndRejectsBadXml()
-        Dim x As New STXmlReader("<r><t>a &lt;b&gt; &amp; c</t></r>", False)
-        Assert.Equal("a &lt;b&gt; eamp; c", x.getConteudoTag("", "t", 0))
+    Public Sub StringXmlKeepsEscapedBracketsReadsEntitiesAndRejectsBadXml()
+        Dim x As New STXmlReader("<r><t>a &lt;b&gt; &amp; &quot;c&quot; &apos;d&apos; &#38; &#x26; M&A</t></r>", False)
+        Assert.Equal("a &lt;b&gt; & ""c"" 'd' & & MeA", x.getConteudoTag("", "t", 0))
         Dim ex As Exception = Assert.Throws(Of Exception)(Function() New STXmlReader("<r><t></r>", False))
         Assert.Contains("Erro na abertura", ex.Message)
         Assert.Throws(Of Exception)(Function() New STXmlReader(IO.Path.Combine(IO.Path.GetTempPath(), "nao-existe.xml"), True))
