@@ -53,12 +53,11 @@ Public Class ComRouter
     Sub New()
         Try
 
-            Dim t As Type = GetType(Security.SecurityInputFilter)
             ' This is the process-wide WSE input filter collection. Removing the security
             ' filter type changes how every WSE client in the process handles incoming SOAP
             ' messages, not just this object.
             sifc = Configuration.WebServicesConfiguration.FilterConfiguration.InputFilters
-            sifc.Remove(t)
+            sifc.Remove(GetType(Security.SecurityInputFilter))
             ' A timeout of -1 makes these clients wait indefinitely, so a hung server blocks
             ' the calling thread.
             objLogonWSE.Timeout = -1
@@ -604,7 +603,7 @@ Public Class ThreadStreamer
     ''' </summary>
     Public Sub Executa()
 
-        Do Until termina = True
+        Do Until termina
             System.Threading.Thread.Sleep(3000)
             ' A failed request or an unreadable reply is dropped, and the next cycle asks again.
             Try
@@ -612,11 +611,11 @@ Public Class ThreadStreamer
                 retorno = "<ords>" & objWSE.GetOrdens(maiorDataHora) & "</ords>"
 
                 Dim x As New GarbeRio.Xml.STXmlReader(retorno, False)
-                Dim numOrds As Long
-                Dim a As Long
+                Dim numOrds As Integer
+                Dim a As Integer
                 numOrds = x.getCountTagPai("o")
                 For a = 0 To numOrds - 1
-                    ordem = x.getConteudoTag("", "o", CInt(a), "")
+                    ordem = x.getConteudoTag("", "o", a, "")
                     ' Empty entries are skipped so they never reach the timestamp parse.
                     If Not "" = ordem Then
                         ' Field 4 (index 3) of each pipe-separated order is parsed as a date with
@@ -624,8 +623,8 @@ Public Class ThreadStreamer
                         ' later. An order with fewer than 4 fields, or an unparsable date, is
                         ' skipped.
                         Try
-                            If DateTime.Compare(DateTime.Parse(CStr(ordem.Split(New Char() {"|"c}).GetValue(3))), If(String.IsNullOrEmpty(maiorDataHora), DateTime.MinValue, DateTime.Parse(maiorDataHora))) > 0 Then
-                                maiorDataHora = CStr(ordem.Split(New Char() {"|"c}).GetValue(3))
+                            If DateTime.Compare(DateTime.Parse(ordem.Split(New Char() {"|"c})(3)), If(String.IsNullOrEmpty(maiorDataHora), DateTime.MinValue, DateTime.Parse(maiorDataHora))) > 0 Then
+                                maiorDataHora = ordem.Split(New Char() {"|"c})(3)
                             End If
                         Catch ex As Exception
                         End Try

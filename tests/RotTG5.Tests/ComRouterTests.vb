@@ -14,8 +14,7 @@ Public Class ComRouterTests
     ReadOnly router As New ComRouter
 
     Public Sub New()
-        Dim porta As Integer = FreePort()
-        url = "http://127.0.0.1:" & porta
+        url = "http://127.0.0.1:" & FreePort()
         server = New RouterStandIn.StandInServer(url & "/", "demo", "secret")
         server.Log = log
         server.Start()
