@@ -58,10 +58,10 @@ Public Class ComRouter
             ' messages, not just this object.
             sifc = Configuration.WebServicesConfiguration.FilterConfiguration.InputFilters
             sifc.Remove(GetType(Security.SecurityInputFilter))
-            ' A timeout of -1 makes these clients wait indefinitely, so a hung server blocks
+            ' An infinite timeout makes these clients wait indefinitely, so a hung server blocks
             ' the calling thread.
-            objLogonWSE.Timeout = -1
-            objWSE.Timeout = -1
+            objLogonWSE.Timeout = Timeout.Infinite
+            objWSE.Timeout = Timeout.Infinite
         Catch e As Exception
 
             MessageBox.Show("Erro na criação RotTG5: " & e.StackTrace)

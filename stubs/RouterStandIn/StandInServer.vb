@@ -116,7 +116,7 @@ Public Class StandInServer
         Dim linha As New Text.StringBuilder
         Do
             Dim b As Integer = stream.ReadByte()
-            If b < 0 OrElse b = 10 Then Return linha.ToString().TrimEnd(ChrW(13))
+            If b < 0 OrElse b = AscW(ControlChars.Lf) Then Return linha.ToString().TrimEnd(ControlChars.Cr)
             linha.Append(ChrW(b))
         Loop
     End Function

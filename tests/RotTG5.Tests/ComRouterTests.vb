@@ -34,7 +34,7 @@ Public Class ComRouterTests
 
     Function LogLines() As String()
         SyncLock log
-            Return log.ToString().Split(New Char() {ChrW(10)}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()).ToArray()
+            Return log.ToString().Split(New Char() {ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) l.Trim()).ToArray()
         End SyncLock
     End Function
 
